@@ -84,7 +84,7 @@ Public Class Form1
                 Dim status As Boolean
 
                 status = alreadyused(keyy)
-                If (status > 1) Then
+                If Not status Then
                     'use leftovers
                     If keyy = "" Then
                     Else
@@ -98,9 +98,7 @@ Public Class Form1
                     MsgBox("key already used")
                     hideControls()
                 End If
-            End If
-
-            If "75DXSI47KJO74GVNX67CNC,66LMAG77GEK76ROSN53MLB,83AARV58IEX78QUTD67JYB,69HSCK54UHK65OPOO47EFF,81TMFK62AIH73TNYO52WLH,67VMIS67FWP87QYKF60YVJ,80CMSG75JHC73LDVW54JND,70XQQA51EGE77VRXY46WEN,87MWND65NHS67NWOJ72NVW,75FYSR78FLS69UHYY48LHF,67IQMN65JCJ76COQD65WYN,83KESK66XPH80UVNS74RKR" Like "*" + lastLine.Split("-")(0) + "*" Then
+            ElseIf "75DXSI47KJO74GVNX67CNC,66LMAG77GEK76ROSN53MLB,83AARV58IEX78QUTD67JYB,69HSCK54UHK65OPOO47EFF,81TMFK62AIH73TNYO52WLH,67VMIS67FWP87QYKF60YVJ,80CMSG75JHC73LDVW54JND,70XQQA51EGE77VRXY46WEN,87MWND65NHS67NWOJ72NVW,75FYSR78FLS69UHYY48LHF,67IQMN65JCJ76COQD65WYN,83KESK66XPH80UVNS74RKR" Like "*" + lastLine.Split("-")(0) + "*" Then
                 If (CDate(lastLine.Split("-")(1).Trim) > Now) Then
                     UnhideControls()
 
