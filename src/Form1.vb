@@ -3,31 +3,31 @@ Public Class Form1
 
     Private Shared randomizer As Random = New Random()
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBoxFirstName.TextChanged
+    Private Sub TextBoxFirstName_TextChanged(sender As Object, e As EventArgs) Handles TextBoxFirstName.TextChanged
 
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles LabelFN.Click
+    Private Sub LabelFN_Click(sender As Object, e As EventArgs) Handles LabelFN.Click
 
     End Sub
 
-    Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs) Handles TextBoxEmail.TextChanged
+    Private Sub TextBoxEmail_TextChanged(sender As Object, e As EventArgs) Handles TextBoxEmail.TextChanged
 
     End Sub
 
-    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBoxDesignation.TextChanged
+    Private Sub TextBoxDesignation_TextChanged(sender As Object, e As EventArgs) Handles TextBoxDesignation.TextChanged
 
     End Sub
 
-    Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCompany.TextChanged
+    Private Sub TextBoxCompany_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCompany.TextChanged
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBoxAddress.TextChanged
+    Private Sub TextBoxAddress_TextChanged(sender As Object, e As EventArgs) Handles TextBoxAddress.TextChanged
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLastName.TextChanged
+    Private Sub TextBoxLastName_TextChanged(sender As Object, e As EventArgs) Handles TextBoxLastName.TextChanged
 
     End Sub
 
