@@ -51,8 +51,7 @@ Public Class Form1
     Public Sub ClearControls()
         For Each ctrl As Control In Controls
             If ctrl.GetType() Is GetType(TextBox) Then
-                Dim tb As TextBox = ctrl
-                tb.Text = ""
+                ctrl.Text = ""
             End If
         Next
     End Sub
